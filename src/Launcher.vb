@@ -1,0 +1,3 @@
+Public Class Launcher
+
+End Class
