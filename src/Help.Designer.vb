@@ -65,6 +65,11 @@ Partial Class Help
         Me.generalTextBox.ReadOnly = True
         Me.generalTextBox.Size = New System.Drawing.Size(422, 386)
         Me.generalTextBox.TabIndex = 0
+        Me.generalTextBox.Text = "X-Accnt Launcher runs your programs and web links under the account you log in with." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        "Log in: choose Local for an account of this computer (the Domain is the computer's name) or Network for a directory account (enter the Domain), then enter your UserID and password." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        "The launcher shows the Domain and UserID you logged in with, a button for each custom button and a link for each custom link that has a name. A button runs its action, and a link opens its address, under that account." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        "Properties: set up to three custom buttons (a Name and an Action: a .bat, .cmd, .exe or .msc file), up to three custom links (a Name and a Link), and the Auto Lock time." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        "Auto Lock: after 5, 10 or 20 minutes with no keyboard or mouse input, the launcher locks: it closes and asks for a new login."
         '
         'troubleshootingTabPage
         '
@@ -86,6 +91,12 @@ Partial Class Help
         Me.troubleshootingTextBox.ReadOnly = True
         Me.troubleshootingTextBox.Size = New System.Drawing.Size(423, 357)
         Me.troubleshootingTextBox.TabIndex = 0
+        Me.troubleshootingTextBox.Text = "If a login fails:" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        "- Check that Local or Network is selected to fit your account." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        "- Network: verify your Domain is correct." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        "- Verify your UserID and Password are correct." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        "- Local: the Domain is this computer's name and can't be changed." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        "If a custom button or link does nothing, check its Action or Link in Properties."
         '
         'okButton
         '
