@@ -1,5 +1,8 @@
 #!/bin/sh
-# Builds the launcher and its tests.
+# Builds the launcher, its tests and the stand-ins in stubs/
 set -e
 cd "$(dirname "$0")"
 dotnet build tests/XAccntLauncher.Tests -nologo -v q
+for dir in src/bin/Debug/net48 tests/XAccntLauncher.Tests/bin/Debug/net48; do
+    gcc -shared -fPIC -Wall -o $dir/libadvapi32.so stubs/advapi32.c -lpam
+done

@@ -25,8 +25,11 @@ Public Class Launcher
         ShowCustom(cus2LinkLabel, My.Settings.cus2weblink_name, My.Settings.cus2weblink_link)
         ShowCustom(cus3LinkLabel, My.Settings.cus3weblink_name, My.Settings.cus3weblink_link)
 
-        ' The lock setting holds seconds.
-        lockTimer.Interval = CInt(My.Settings.lock) * 1000
+        ' The lock setting holds seconds. As Properties shows it, a value that is not a number of
+        ' seconds (Mono saves a setting left at its default as an empty string) means 20 minutes.
+        Dim seconds As Integer
+        If Not Integer.TryParse(My.Settings.lock, seconds) OrElse seconds < 1 Then seconds = 1200
+        lockTimer.Interval = seconds * 1000
     End Sub
 
     Private Sub ShowCustom(ByVal item As Control, ByVal name As String, ByVal action As String)

@@ -103,4 +103,11 @@ Public Class LauncherTests
         End Try
     End Sub
 
+    <Fact>
+    Sub EmptyLockSettingMeansTwentyMinutes()
+        Using l = OpenLauncher(Environment.UserName, "pw", "")
+            Assert.Equal(1200000, l.lockTimer.Interval)
+        End Using
+    End Sub
+
 End Class

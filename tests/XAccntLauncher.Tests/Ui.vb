@@ -30,6 +30,39 @@ Module Ui
         t.Start()
     End Sub
 
+    ''' <summary>Clicks the button of message box box whose text is button, and returns the message.</summary>
+    Function Answer(ByVal box As Form, ByVal button As String) As String
+        Dim message = CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
+        box.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = button).PerformClick()
+        Return message
+    End Function
+
+    ''' <summary>
+    ''' Clicks Log In on a, with the given login type, UserID and password, and returns what it
+    ''' showed: the launcher's domain and UserID, or the message of the error box.
+    ''' </summary>
+    Function LogIn(ByVal a As Authentication, ByVal network As Boolean, ByVal user As String, ByVal password As String) As String
+        Dim shown = "nothing"
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(o) o.Visible AndAlso (TypeOf o Is Launcher OrElse o.Text = "Error!"))
+                               If TypeOf f Is Launcher Then
+                                   shown = CType(f, Launcher).domainLabel.Text & " " & CType(f, Launcher).userIDLabel.Text
+                                   f.Close()
+                               ElseIf f IsNot Nothing Then
+                                   shown = Answer(f, "OK")
+                               End If
+                           End Sub
+        t.Start()
+        a.networkRadioButton.Checked = network
+        a.localRadioButton.Checked = Not network
+        a.userIDTextBox.Text = user
+        a.passTextBox.Text = password
+        a.loginButton.PerformClick()
+        t.Dispose()
+        Return shown
+    End Function
+
     ''' <summary>Shows a launcher as Authentication fills it after a login as user.</summary>
     Function OpenLauncher(ByVal user As String, ByVal password As String, Optional ByVal lock As String = "1200") As Launcher
         My.Settings.lock = lock
