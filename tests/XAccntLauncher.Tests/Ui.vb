@@ -16,9 +16,9 @@ Module Ui
 
     ''' <summary>
     ''' Runs act, from the message loop, on the first shown form titled title: this reaches a
-    ''' dialog or message box while its modal loop runs.
+    ''' dialog or message box while its modal loop runs. Disposing the timer returned stops the watch.
     ''' </summary>
-    Sub WhenShown(ByVal title As String, ByVal act As Action(Of Form))
+    Function WhenShown(ByVal title As String, ByVal act As Action(Of Form)) As Timer
         Dim t As New Timer With {.Interval = 50}
         AddHandler t.Tick, Sub()
                                Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(o) o.Visible AndAlso o.Text = title)
@@ -28,7 +28,8 @@ Module Ui
                                End If
                            End Sub
         t.Start()
-    End Sub
+        Return t
+    End Function
 
     ''' <summary>Clicks the button of message box box whose text is button, and returns the message.</summary>
     Function Answer(ByVal box As Form, ByVal button As String) As String
