@@ -64,7 +64,7 @@ Public Class Launcher
         ' Authentication window asks for a new login.
         lockTimer.Stop()
         credsModule.ss.Clear()
-        For Each f As Form In OwnedForms
+        For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(o) o.Owner Is Me).ToList()
             f.Close()
         Next
         Dim a As New Authentication

@@ -104,6 +104,19 @@ Public Class LauncherTests
     End Sub
 
     <Fact>
+    Sub LockClosesAnOpenDialogToo()
+        Try
+            Dim l = OpenLauncher(Environment.UserName, "pw", "1")
+            l.propertiesButton.PerformClick()
+            Assert.True(WaitFor(Function() l.IsDisposed))
+            Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(f) TypeOf f Is Properties AndAlso f.Visible)
+            Application.OpenForms.OfType(Of Authentication).Single(Function(f) f.Visible).Close()
+        Finally
+            My.Settings.lock = "1200"
+        End Try
+    End Sub
+
+    <Fact>
     Sub EmptyLockSettingMeansTwentyMinutes()
         Using l = OpenLauncher(Environment.UserName, "pw", "")
             Assert.Equal(1200000, l.lockTimer.Interval)
