@@ -12,7 +12,7 @@ Public Class LauncherTests
         My.Settings.cus1button_action = script
         My.Settings.cus2button_name = ""
         My.Settings.cus2button_action = script
-        Using l = OpenLauncher(Environment.UserName, "pw")
+        Using l = OpenLauncher()
             Assert.True(l.cus1Button.Visible)
             Assert.Equal("Run it", l.cus1Button.Text)
             Assert.False(l.cus2Button.Visible)
@@ -27,7 +27,7 @@ Public Class LauncherTests
         Environment.SetEnvironmentVariable("EXPLORER_LOG", log)
         My.Settings.cus2weblink_name = "Intranet"
         My.Settings.cus2weblink_link = "http://intranet.example/start"
-        Using l = OpenLauncher(Environment.UserName, "pw")
+        Using l = OpenLauncher()
             Assert.Equal("Intranet", l.cus2LinkLabel.Text)
             l.cus2LinkLabel.GetType().GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
                 Invoke(l.cus2LinkLabel, {New LinkLabelLinkClickedEventArgs(l.cus2LinkLabel.Links(0))})
@@ -40,7 +40,7 @@ Public Class LauncherTests
     Sub PropertiesSavesANewButtonThatTheLauncherShows()
         My.Settings.cus3button_name = ""
         My.Settings.cus3button_action = ""
-        Using l = OpenLauncher(Environment.UserName, "pw")
+        Using l = OpenLauncher()
             Assert.False(l.cus3Button.Visible)
             WhenShown("Properties -- X-Accnt Launcher", Sub(f)
                                                             Dim p = CType(f, Properties)
@@ -62,7 +62,7 @@ Public Class LauncherTests
         My.Settings.cus1button_action = "/bin/true"
         My.Settings.cus1weblink_name = ""
         My.Settings.cus1weblink_link = ""
-        Using l = OpenLauncher(Environment.UserName, "pw"), p As New Properties
+        Using l = OpenLauncher(), p As New Properties
             p.Show()
             p.cus1nameTextBox.Text = "New"
             p.cus1actionTextBox.Text = ""
@@ -78,7 +78,7 @@ Public Class LauncherTests
     <Fact>
     Sub HelpOpensWithTextInBothTabsAndOKClosesIt()
         Dim general = "", troubleshooting = ""
-        Using l = OpenLauncher(Environment.UserName, "pw")
+        Using l = OpenLauncher()
             WhenShown("Help -- X-Accnt Launcher", Sub(f)
                                                       Dim h = CType(f, Help)
                                                       general = h.generalTextBox.Text
@@ -94,7 +94,7 @@ Public Class LauncherTests
     <Fact>
     Sub IdleLauncherLocks()
         Try
-            Dim l = OpenLauncher(Environment.UserName, "pw", "1")
+            Dim l = OpenLauncher("1")
             Assert.True(WaitFor(Function() l.IsDisposed))
             Assert.Equal(0, credsModule.ss.Length)
             Application.OpenForms.OfType(Of Authentication).Single(Function(f) f.Visible).Close()
@@ -106,7 +106,7 @@ Public Class LauncherTests
     <Fact>
     Sub LockClosesAnOpenDialogToo()
         Try
-            Dim l = OpenLauncher(Environment.UserName, "pw", "1")
+            Dim l = OpenLauncher("1")
             l.propertiesButton.PerformClick()
             Assert.True(WaitFor(Function() l.IsDisposed))
             Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(f) TypeOf f Is Properties AndAlso f.Visible)
@@ -118,7 +118,7 @@ Public Class LauncherTests
 
     <Fact>
     Sub EmptyLockSettingMeansTwentyMinutes()
-        Using l = OpenLauncher(Environment.UserName, "pw", "")
+        Using l = OpenLauncher("")
             Assert.Equal(1200000, l.lockTimer.Interval)
         End Using
     End Sub

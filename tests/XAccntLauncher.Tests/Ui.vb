@@ -64,16 +64,14 @@ Module Ui
         Return shown
     End Function
 
-    ''' <summary>Shows a launcher as Authentication fills it after a login as user.</summary>
-    Function OpenLauncher(ByVal user As String, ByVal password As String, Optional ByVal lock As String = "1200") As Launcher
+    ''' <summary>Shows a launcher as Authentication fills it after a local login as this user.</summary>
+    Function OpenLauncher(Optional ByVal lock As String = "1200") As Launcher
         My.Settings.lock = lock
         credsModule.ss.Clear()
-        For Each c In password
-            credsModule.ss.AppendChar(c)
-        Next
+        credsModule.ss.AppendChar("p"c)
         Dim l As New Launcher
         l.domainLabel.Text = Environment.MachineName
-        l.userIDLabel.Text = user
+        l.userIDLabel.Text = Environment.UserName
         l.Show()
         Return l
     End Function
