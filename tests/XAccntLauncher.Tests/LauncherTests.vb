@@ -92,23 +92,12 @@ Public Class LauncherTests
     End Sub
 
     <Fact>
-    Sub IdleLauncherLocks()
-        Try
-            Dim l = OpenLauncher("1")
-            Assert.True(WaitFor(Function() l.IsDisposed))
-            Assert.Equal(0, credsModule.ss.Length)
-            Application.OpenForms.OfType(Of Authentication).Single(Function(f) f.Visible).Close()
-        Finally
-            My.Settings.lock = "1200"
-        End Try
-    End Sub
-
-    <Fact>
-    Sub LockClosesAnOpenDialogToo()
+    Sub IdleLauncherLocksAndClosesItsOpenDialog()
         Try
             Dim l = OpenLauncher("1")
             l.propertiesButton.PerformClick()
             Assert.True(WaitFor(Function() l.IsDisposed))
+            Assert.Equal(0, credsModule.ss.Length)
             Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(f) TypeOf f Is Properties AndAlso f.Visible)
             Application.OpenForms.OfType(Of Authentication).Single(Function(f) f.Visible).Close()
         Finally
