@@ -94,9 +94,14 @@ Public Class LauncherTests
     <Fact>
     Sub IdleLauncherLocksAndClosesItsOpenDialog()
         Try
-            Dim l = OpenLauncher("1")
-            l.propertiesButton.PerformClick()
-            Assert.True(WaitFor(Function() l.IsDisposed))
+            My.Settings.lock = "1"
+            credsModule.ss.AppendChar("p"c)
+            ' Shown as Authentication shows it, modally; locking closes it while Properties is open.
+            Dim l As New Launcher
+            Using WhenShown("X-Accnt Launcher -- 3.0!", Sub(f) l.propertiesButton.PerformClick())
+                l.ShowDialog()
+            End Using
+            Assert.False(l.Visible)
             Assert.Equal(0, credsModule.ss.Length)
             Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(f) TypeOf f Is Properties AndAlso f.Visible)
             Application.OpenForms.OfType(Of Authentication).Single(Function(f) f.Visible).Close()
