@@ -1,5 +1,5 @@
 #!/bin/sh
-# Builds the launcher, its tests and the stand-ins in stubs/
+# Builds the launcher, its tests and the stand-ins in stubs/.
 set -e
 cd "$(dirname "$0")"
 dotnet build tests/XAccntLauncher.Tests -nologo -v q
