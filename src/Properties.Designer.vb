@@ -600,7 +600,6 @@ Partial Class Properties
         'localRadioButton
         '
         Me.localRadioButton.AutoSize = True
-        Me.localRadioButton.Checked = True
         Me.localRadioButton.Location = New System.Drawing.Point(391, 19)
         Me.localRadioButton.Name = "localRadioButton"
         Me.localRadioButton.Size = New System.Drawing.Size(122, 17)

@@ -57,6 +57,20 @@ Public Class LauncherTests
     End Sub
 
     <Fact>
+    Sub PropertiesOKKeepsANetworkLogin()
+        My.Settings.authtype = True
+        My.Settings.domain = "localhost:3389/dc=xal,dc=test"
+        My.Settings.Save()
+        Using l = OpenLauncher()
+            WhenShown("Properties -- X-Accnt Launcher", Sub(f) CType(f, Properties).okButton.PerformClick())
+            l.propertiesButton.PerformClick()
+        End Using
+        My.Settings.Reload()
+        Assert.True(My.Settings.authtype)
+        Assert.Equal("localhost:3389/dc=xal,dc=test", My.Settings.domain)
+    End Sub
+
+    <Fact>
     Sub ApplyKeepsAButtonWithoutActionAndALinkWithoutNameUnsaved()
         My.Settings.cus1button_name = "Old"
         My.Settings.cus1button_action = "/bin/true"
