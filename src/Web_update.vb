@@ -9,7 +9,7 @@ Class Web_update
         Dim uri As String = "http://updates.example/xal/files/xal_version.html"
         Downuri = "http://updates.example/xal/files/XAL_Setup.exe"
 
-        Dim vesrs As Integer
+        Dim vesrs As Version
 
         Dim request As HttpWebRequest = CType(HttpWebRequest.Create(uri.ToString()), HttpWebRequest)
         Dim response As HttpWebResponse = CType(request.GetResponse(), HttpWebResponse)
@@ -35,22 +35,21 @@ Class Web_update
 
         Loop
 
-        Dim streamWriter As New FileStream("version.txt", FileMode.OpenOrCreate, FileAccess.Write)
-
-        streamWriter.Write(Buffer, 0, GetByte)
         stream.Close()
-        streamWriter.Close()
+        Using streamWriter As New FileStream("version.txt", FileMode.Create, FileAccess.Write)
+            streamWriter.Write(Buffer, 0, GetByte)
+        End Using
 
-        Dim StrReader As New StreamReader("version.txt")
-        vesrs = CInt(StrReader.ReadToEnd.Replace(".", "").Substring(0, 4))
-        StrReader.Close()
+        Using StrReader As New StreamReader("version.txt")
+            vesrs = New Version(StrReader.ReadToEnd.Trim())
+        End Using
 
-        If vesrs > CInt(Application.ProductVersion.Replace(".", "")) Then
+        If vesrs > New Version(Application.ProductVersion) Then
             Dim r As Integer = MessageBox.Show("There is a newer version of X-Accnt Launcher available." & Chr(13) & Chr(10) &
                                                "Would you like to update now?", "Update Available!",
                                                MessageBoxButtons.YesNo, MessageBoxIcon.Information)
             If r = DialogResult.Yes Then
-                Shell("""C:\Program Files (x86)\Northwind Labs, Inc\X-Accnt Launcher\XAL_Updater.exe"" /checknow", AppWinStyle.MinimizedFocus)
+                Shell("""" & Path.Combine(My.Application.Info.DirectoryPath, "XAL_Updater.exe") & """ /checknow", AppWinStyle.MinimizedFocus)
             End If
         End If
 
