@@ -176,9 +176,13 @@ Public Class Properties
     End Sub
 
     Private Sub okButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles okButton.Click
-        ' This runs Apply's validation and save before closing. The form closes even if Apply
+        ' This runs Apply's validation and save before closing. The form stays open if Apply
         ' marked errors.
+        ErrorProvider.Clear()
         applyButton.PerformClick()
+        For Each c As Control In {cus1nameTextBox, action1Button, cus2nameTextBox, action2Button, cus3nameTextBox, action3Button, cuslink1nameTextBox, cuslink1linkTextBox, cuslink2nameTextBox, cuslink2linkTextBox, cuslink3nameTextBox, cuslink3linkTextBox}
+            If ErrorProvider.GetError(c) <> "" Then Return
+        Next
         Me.Close()
     End Sub
 

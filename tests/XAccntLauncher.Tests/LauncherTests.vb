@@ -13,6 +13,8 @@ Public Class LauncherTests
         My.Settings.cus2button_name = ""
         My.Settings.cus2button_action = script
         Using l = OpenLauncher()
+            ' Leaves no button that Properties' OK would refuse in the other tests.
+            My.Settings.cus2button_action = ""
             Assert.True(l.cus1Button.Visible)
             Assert.Equal("Run it", l.cus1Button.Text)
             Assert.False(l.cus2Button.Visible)
