@@ -194,6 +194,8 @@ Module credsModule
         Catch
             Success = False
         End Try
+        Searcher.Dispose()
+        Entry.Dispose()
 
         ' Clear the password from memory
         Password = Nothing
