@@ -9,46 +9,45 @@ Class Web_update
         Dim uri As String = "http://updates.example/xal/files/xal_version.html"
         Downuri = "http://updates.example/xal/files/XAL_Setup.exe"
 
-        Dim vesrs As Version
+        Dim serverVersion As Version
 
-        Dim request As HttpWebRequest = CType(HttpWebRequest.Create(uri.ToString()), HttpWebRequest)
+        Dim request As HttpWebRequest = CType(HttpWebRequest.Create(uri), HttpWebRequest)
         Dim response As HttpWebResponse = CType(request.GetResponse(), HttpWebResponse)
 
         Dim stream As Stream
         stream = response.GetResponseStream()
 
         Dim Buffer(100000) As Byte
-        Dim BkSize As Integer = Buffer.Length
-        Dim ByteSize As Integer
-        Dim GetByte As Integer = 0
+        Dim BytesLeft As Integer = Buffer.Length
+        Dim BytesRead As Integer
+        Dim TotalRead As Integer = 0
 
-        Do While BkSize > 0
+        Do While BytesLeft > 0
 
-            ByteSize = stream.Read(Buffer, GetByte, BkSize)
+            BytesRead = stream.Read(Buffer, TotalRead, BytesLeft)
 
-            If ByteSize = 0 Then
+            If BytesRead = 0 Then
                 Exit Do
             Else
-                GetByte += ByteSize
-                BkSize -= ByteSize
+                TotalRead += BytesRead
+                BytesLeft -= BytesRead
             End If
 
         Loop
 
         stream.Close()
-        Using streamWriter As New FileStream("version.txt", FileMode.Create, FileAccess.Write)
-            streamWriter.Write(Buffer, 0, GetByte)
+        Using versionFile As New FileStream("version.txt", FileMode.Create, FileAccess.Write)
+            versionFile.Write(Buffer, 0, TotalRead)
         End Using
 
         Using StrReader As New StreamReader("version.txt")
-            vesrs = New Version(StrReader.ReadToEnd.Trim())
+            serverVersion = New Version(StrReader.ReadToEnd.Trim())
         End Using
 
-        If vesrs > New Version(Application.ProductVersion) Then
-            Dim r As Integer = MessageBox.Show("There is a newer version of X-Accnt Launcher available." & Chr(13) & Chr(10) &
-                                               "Would you like to update now?", "Update Available!",
-                                               MessageBoxButtons.YesNo, MessageBoxIcon.Information)
-            If r = DialogResult.Yes Then
+        If serverVersion > New Version(Application.ProductVersion) Then
+            If MessageBox.Show("There is a newer version of X-Accnt Launcher available." & vbCrLf &
+                               "Would you like to update now?", "Update Available!",
+                               MessageBoxButtons.YesNo, MessageBoxIcon.Information) = DialogResult.Yes Then
                 Shell("""" & Path.Combine(My.Application.Info.DirectoryPath, "XAL_Updater.exe") & """ /checknow", AppWinStyle.MinimizedFocus)
             End If
         End If
