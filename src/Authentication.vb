@@ -88,7 +88,7 @@ Public Class Authentication
             Else
                 'Authentication Failed
                 MessageBox.Show("Network Authentication Failed!" & vbCrLf & "Verify your Domain, UserID and Password are correct.", "Error!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                passTextBox.Focus.Equals(True)
+                passTextBox.Focus()
             End If
         End If
 
@@ -112,7 +112,7 @@ Public Class Authentication
             Else
                 'Authentication Failed
                 MessageBox.Show("Authentication Failed!" & vbCrLf & "Verify your UserID and Password are correct.", "Error!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                passTextBox.Focus.Equals(True)
+                passTextBox.Focus()
             End If
         End If
 
