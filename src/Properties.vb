@@ -5,7 +5,7 @@
 Public Class Properties
     Dim strDomain As String
     Dim strLDAP As String
-    Dim strAuth As Boolean
+    Dim blnAuth As Boolean
     Dim strCus1ButtonName As String
     Dim strCus1ButtonAction As String
     Dim strCus2ButtonName As String
@@ -87,13 +87,11 @@ Public Class Properties
         ErrorProvider.SetError(cuslink3linkTextBox, Nothing)
     End Sub
 
-    Private Sub resetlinksLinkLabel_LinkClicked_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles resetlinksLinkLabel.LinkClicked
+    Private Sub resetlinksLinkLabel_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles resetlinksLinkLabel.LinkClicked
         ' The value is compared with DialogResult.Yes, so only a Yes clears the fields. Clearing
         ' changes only the form, and nothing is stored until Apply.
-        Dim result As Long
-        result = MessageBox.Show("This will reset all your custom links." _
-        & Chr(13) & Chr(10) & "Are you sure?", "Confirm Reset - ", MessageBoxButtons.YesNo, MessageBoxIcon.Hand)
-        If result = DialogResult.Yes Then
+        If MessageBox.Show("This will reset all your custom links." _
+        & vbCrLf & "Are you sure?", "Confirm Reset - ", MessageBoxButtons.YesNo, MessageBoxIcon.Hand) = DialogResult.Yes Then
             cuslink1nameTextBox.Text = Nothing
             cuslink1linkTextBox.Text = Nothing
             cuslink2nameTextBox.Text = Nothing
@@ -161,9 +159,7 @@ Public Class Properties
     End Sub
 
     Private Sub resetbuttonsLinkLabel_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles resetbuttonsLinkLabel.LinkClicked
-        Dim result As Long
-        result = MessageBox.Show("This will reset all your custom buttons." & Chr(13) & Chr(10) & "Are you sure?", "Confirm Reset - ", MessageBoxButtons.YesNo, MessageBoxIcon.Hand)
-        If result = DialogResult.Yes Then
+        If MessageBox.Show("This will reset all your custom buttons." & vbCrLf & "Are you sure?", "Confirm Reset - ", MessageBoxButtons.YesNo, MessageBoxIcon.Hand) = DialogResult.Yes Then
             cus1nameTextBox.Text = Nothing
             cus1actionTextBox.Text = Nothing
             cus2nameTextBox.Text = Nothing
@@ -281,11 +277,11 @@ Public Class Properties
         ' True means network authentication and False means local, the same mapping Load reads
         ' back.
         If netRadioButton.Checked = True Then
-            strAuth = True
+            blnAuth = True
         Else
-            strAuth = False
+            blnAuth = False
         End If
-        My.Settings.authtype = strAuth
+        My.Settings.authtype = blnAuth
 
         ' Saved as seconds: 5, 10 and 20 minutes become 300, 600 and 1200. If no radio is checked,
         ' the stored value stays as it was.
