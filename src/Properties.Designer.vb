@@ -29,7 +29,7 @@ Partial Class Properties
         Me.applyButton = New System.Windows.Forms.Button
         Me.ErrorProvider = New System.Windows.Forms.ErrorProvider(Me.components)
         Me.TabControl1 = New System.Windows.Forms.TabControl
-        Me.autolockTabPage = New System.Windows.Forms.TabPage
+        Me.cuspropTabPage = New System.Windows.Forms.TabPage
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.TextBox1 = New System.Windows.Forms.TextBox
         Me.custombuttonsGroupBox = New System.Windows.Forms.GroupBox
@@ -69,7 +69,7 @@ Partial Class Properties
         Me.cuslink1linkTextBox = New System.Windows.Forms.TextBox
         Me.cuslink1nameTextBox = New System.Windows.Forms.TextBox
         Me.resetlinksLinkLabel = New System.Windows.Forms.LinkLabel
-        Me.cuspropTabPage = New System.Windows.Forms.TabPage
+        Me.autolockTabPage = New System.Windows.Forms.TabPage
         Me.environmentGroupBox = New System.Windows.Forms.GroupBox
         Me.netRadioButton = New System.Windows.Forms.RadioButton
         Me.localRadioButton = New System.Windows.Forms.RadioButton
@@ -87,7 +87,7 @@ Partial Class Properties
         Me.OpenFileDialog = New System.Windows.Forms.OpenFileDialog
         CType(Me.ErrorProvider, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TabControl1.SuspendLayout()
-        Me.autolockTabPage.SuspendLayout()
+        Me.cuspropTabPage.SuspendLayout()
         Me.GroupBox1.SuspendLayout()
         Me.custombuttonsGroupBox.SuspendLayout()
         Me.button3GroupBox.SuspendLayout()
@@ -97,7 +97,7 @@ Partial Class Properties
         Me.link3GroupBox.SuspendLayout()
         Me.link2GroupBox.SuspendLayout()
         Me.link1GroupBox.SuspendLayout()
-        Me.cuspropTabPage.SuspendLayout()
+        Me.autolockTabPage.SuspendLayout()
         Me.environmentGroupBox.SuspendLayout()
         CType(Me.lockPictureBox, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.autolockGroupBox.SuspendLayout()
@@ -139,24 +139,24 @@ Partial Class Properties
         '
         'TabControl1
         '
-        Me.TabControl1.Controls.Add(Me.autolockTabPage)
         Me.TabControl1.Controls.Add(Me.cuspropTabPage)
+        Me.TabControl1.Controls.Add(Me.autolockTabPage)
         Me.TabControl1.Location = New System.Drawing.Point(3, 3)
         Me.TabControl1.Name = "TabControl1"
         Me.TabControl1.SelectedIndex = 0
         Me.TabControl1.Size = New System.Drawing.Size(594, 332)
         Me.TabControl1.TabIndex = 13
         '
-        'autolockTabPage
+        'cuspropTabPage
         '
-        Me.autolockTabPage.BackColor = System.Drawing.SystemColors.Control
-        Me.autolockTabPage.Controls.Add(Me.GroupBox1)
-        Me.autolockTabPage.Location = New System.Drawing.Point(4, 22)
-        Me.autolockTabPage.Name = "autolockTabPage"
-        Me.autolockTabPage.Padding = New System.Windows.Forms.Padding(3)
-        Me.autolockTabPage.Size = New System.Drawing.Size(586, 306)
-        Me.autolockTabPage.TabIndex = 0
-        Me.autolockTabPage.Text = "Custom Functions"
+        Me.cuspropTabPage.BackColor = System.Drawing.SystemColors.Control
+        Me.cuspropTabPage.Controls.Add(Me.GroupBox1)
+        Me.cuspropTabPage.Location = New System.Drawing.Point(4, 22)
+        Me.cuspropTabPage.Name = "cuspropTabPage"
+        Me.cuspropTabPage.Padding = New System.Windows.Forms.Padding(3)
+        Me.cuspropTabPage.Size = New System.Drawing.Size(586, 306)
+        Me.cuspropTabPage.TabIndex = 0
+        Me.cuspropTabPage.Text = "Custom Functions"
         '
         'GroupBox1
         '
@@ -558,18 +558,18 @@ Partial Class Properties
         Me.resetlinksLinkLabel.Text = "Reset Custom Links"
         Me.ToolTip.SetToolTip(Me.resetlinksLinkLabel, "Resets user created custom links")
         '
-        'cuspropTabPage
+        'autolockTabPage
         '
-        Me.cuspropTabPage.BackColor = System.Drawing.SystemColors.Control
-        Me.cuspropTabPage.Controls.Add(Me.environmentGroupBox)
-        Me.cuspropTabPage.Controls.Add(Me.lockPictureBox)
-        Me.cuspropTabPage.Controls.Add(Me.autolockGroupBox)
-        Me.cuspropTabPage.Location = New System.Drawing.Point(4, 22)
-        Me.cuspropTabPage.Name = "cuspropTabPage"
-        Me.cuspropTabPage.Padding = New System.Windows.Forms.Padding(3)
-        Me.cuspropTabPage.Size = New System.Drawing.Size(586, 306)
-        Me.cuspropTabPage.TabIndex = 1
-        Me.cuspropTabPage.Text = "Auto Lock"
+        Me.autolockTabPage.BackColor = System.Drawing.SystemColors.Control
+        Me.autolockTabPage.Controls.Add(Me.environmentGroupBox)
+        Me.autolockTabPage.Controls.Add(Me.lockPictureBox)
+        Me.autolockTabPage.Controls.Add(Me.autolockGroupBox)
+        Me.autolockTabPage.Location = New System.Drawing.Point(4, 22)
+        Me.autolockTabPage.Name = "autolockTabPage"
+        Me.autolockTabPage.Padding = New System.Windows.Forms.Padding(3)
+        Me.autolockTabPage.Size = New System.Drawing.Size(586, 306)
+        Me.autolockTabPage.TabIndex = 1
+        Me.autolockTabPage.Text = "Auto Lock"
         '
         'environmentGroupBox
         '
@@ -724,7 +724,7 @@ Partial Class Properties
         Me.Text = "Properties -- X-Accnt Launcher"
         CType(Me.ErrorProvider, System.ComponentModel.ISupportInitialize).EndInit()
         Me.TabControl1.ResumeLayout(False)
-        Me.autolockTabPage.ResumeLayout(False)
+        Me.cuspropTabPage.ResumeLayout(False)
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()
         Me.custombuttonsGroupBox.ResumeLayout(False)
@@ -743,7 +743,7 @@ Partial Class Properties
         Me.link2GroupBox.PerformLayout()
         Me.link1GroupBox.ResumeLayout(False)
         Me.link1GroupBox.PerformLayout()
-        Me.cuspropTabPage.ResumeLayout(False)
+        Me.autolockTabPage.ResumeLayout(False)
         Me.environmentGroupBox.ResumeLayout(False)
         Me.environmentGroupBox.PerformLayout()
         CType(Me.lockPictureBox, System.ComponentModel.ISupportInitialize).EndInit()
@@ -757,8 +757,8 @@ Partial Class Properties
     Friend WithEvents applyButton As System.Windows.Forms.Button
     Friend WithEvents ErrorProvider As System.Windows.Forms.ErrorProvider
     Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
-    Friend WithEvents autolockTabPage As System.Windows.Forms.TabPage
     Friend WithEvents cuspropTabPage As System.Windows.Forms.TabPage
+    Friend WithEvents autolockTabPage As System.Windows.Forms.TabPage
     Friend WithEvents ToolTip As System.Windows.Forms.ToolTip
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
